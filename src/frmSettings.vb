@@ -68,9 +68,9 @@ Public Class frmSettings
         FolderBrowserResult = Me.dialogFolderScreenshot.ShowDialog()
 
         If FolderBrowserResult = DialogResult.OK Then
-            ' Cancelling keeps the old path. The trailing backslash matches the form of the
-            ' default path.
-            Me.txtScreenshotpath.Text = Me.dialogFolderScreenshot.SelectedPath & "\"
+            ' Cancelling keeps the old path. The trailing separator ("\" on Windows) matches the
+            ' form of the default path.
+            Me.txtScreenshotpath.Text = Me.dialogFolderScreenshot.SelectedPath & IO.Path.DirectorySeparatorChar
         End If
     End Sub
 
