@@ -68,12 +68,12 @@ Public Class frmWorldMap
         End If
 
         If zoomed = True AndAlso (e.MouseButtonsPressed = Windows.Forms.MouseButtons.Right Or e.MouseButtonsPressed = Windows.Forms.MouseButtons.Middle) Then
-            ' Pans 100 pixels toward the clicked side on each axis. A cursor exactly on the centre
-            ' line leaves that axis unchanged.
-            If Windows.Forms.Cursor.Position.X - Me.Left < Me.Width / 2 Then browser.Left = browser.Left + 100
-            If Windows.Forms.Cursor.Position.X - Me.Left > Me.Width / 2 Then browser.Left = browser.Left - 100
-            If Windows.Forms.Cursor.Position.Y - Me.Top < Me.Height / 2 Then browser.Top = browser.Top + 100
-            If Windows.Forms.Cursor.Position.Y - Me.Top > Me.Height / 2 Then browser.Top = browser.Top - 100
+            ' Pans 100 pixels toward the clicked side on each axis, no further than the clamps
+            ' above allow. A cursor exactly on the centre line leaves that axis unchanged.
+            If Windows.Forms.Cursor.Position.X - Me.Left < Me.Width / 2 Then browser.Left = Math.Min(browser.Left + 100, 0)
+            If Windows.Forms.Cursor.Position.X - Me.Left > Me.Width / 2 Then browser.Left = Math.Max(browser.Left - 100, -browser.Width + Me.Width)
+            If Windows.Forms.Cursor.Position.Y - Me.Top < Me.Height / 2 Then browser.Top = Math.Min(browser.Top + 100, 0)
+            If Windows.Forms.Cursor.Position.Y - Me.Top > Me.Height / 2 Then browser.Top = Math.Max(browser.Top - 100, -browser.Height + Me.Height - 12)
         End If
     End Sub
     Private Sub lblClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblClose.Click
