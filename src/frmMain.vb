@@ -26,7 +26,7 @@ Public Class frmMain
         frmSettings.Show()
     End Sub
 
-    Private Sub lblRsWiki_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblHelpSite.Click
+    Private Sub lblHelpSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblHelpSite.Click
         ' A second click closes the help window instead of reloading it.
         If frmBrowser.Visible Then
             frmBrowser.Close()
