@@ -63,11 +63,7 @@ Public Class frmSettings
     End Sub
 
     Private Sub btnChangeScreenshotDirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeScreenshotDirectory.Click
-        Dim FolderBrowserResult As DialogResult
-
-        FolderBrowserResult = Me.dialogFolderScreenshot.ShowDialog()
-
-        If FolderBrowserResult = DialogResult.OK Then
+        If Me.dialogFolderScreenshot.ShowDialog() = DialogResult.OK Then
             ' Cancelling keeps the old path. The trailing separator ("\" on Windows) matches the
             ' form of the default path.
             Me.txtScreenshotpath.Text = Me.dialogFolderScreenshot.SelectedPath & IO.Path.DirectorySeparatorChar
