@@ -92,7 +92,7 @@ Public Class frmSettings
     End Sub
 
     Private Sub btnReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReset.Click
-        Me.txtPrintScreenButton.Text = "44"
+        Me.txtPrintScreenButton.Text = Keys.PrintScreen
     End Sub
 
     Private Sub boxTimerSound_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles boxTimerSound.CheckedChanged
